@@ -6,7 +6,6 @@ Namespace Guna.UI2.WinForms
 
         Private WithEvents Box As New TextBox() With {.BorderStyle = BorderStyle.None, .BackColor = Color.White}
         Private WithEvents Placeholder As New Label() With {.BackColor = Color.White, .ForeColor = Color.Gray}
-        Private _defaultText As String = ""
 
         Public Property BorderColor As Color = Color.Silver
         Public ReadOnly Property DisabledState As New ControlState()
@@ -29,12 +28,8 @@ Namespace Guna.UI2.WinForms
             End Set
         End Property
 
-        Public Property DefaultText As String
-            Get
-                Return _defaultText
-            End Get
+        Public WriteOnly Property DefaultText As String
             Set(value As String)
-                _defaultText = value
                 Text = value
             End Set
         End Property
