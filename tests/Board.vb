@@ -51,15 +51,14 @@ Module Board
     End Sub
 
     ''' <summary>Quits every window and starts the board again from what is saved.</summary>
-    Public Function Restart() As Form
+    Public Sub Restart()
         Forms.Form1 = Nothing
         Forms.Form2 = Nothing
         Forms.Form3 = Nothing
         Forms.Form4 = Nothing
         Settings.Reload()
         Forms.Form1.Show()
-        Return Forms.Form1
-    End Function
+    End Sub
 End Module
 
 ''' <summary>Points the user settings at a folder of their own, so no test touches the user's own schedule.</summary>
