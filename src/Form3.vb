@@ -79,8 +79,11 @@ Public Class Form3
     End Sub
 
     Private Sub Guna2Button2_Click(sender As Object, e As EventArgs) Handles Guna2Button2.Click
-        ' Hidden first so this settings window is not drawn into the capture.
+        ' Hidden first, and the board repainted where it stood, so this settings window is not
+        ' drawn into the capture.
         Me.Hide()
+        Form1.Refresh()
+        Application.DoEvents()
         ' Uses the working area of the monitor showing Form1, so the taskbar is left out and a
         ' second monitor is captured correctly.
         Dim bnds As Rectangle = Screen.FromHandle(Form1.Handle).WorkingArea

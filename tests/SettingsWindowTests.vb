@@ -46,24 +46,31 @@ Public Class SettingsWindowTests
         Next
     End Sub
 
-    ''' <summary>Takes the photo, answering the save dialog with Save (into path) or Cancel.</summary>
-    Private Shared Function TakePhoto(path As String, answer As String) As Boolean
-        Dim settingsHidden As Boolean
+    ''' <summary>
+    ''' Takes the photo once the board and the settings window are painted on the screen, answering
+    ''' the save dialog with Save (into path) or Cancel. Returns where the preview panel stood on the
+    ''' screen.
+    ''' </summary>
+    Private Shared Function TakePhoto(path As String, answer As String) As Rectangle
         Dim timer As New Timer() With {.Interval = 300}
         AddHandler timer.Tick,
             Sub()
                 Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Save As")
                 If dialog Is Nothing Then Return
                 timer.Stop()
-                settingsHidden = Not Forms.Form3.Visible
                 dialog.Controls.OfType(Of ComboBox)().First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                 dialog.Controls.OfType(Of Button)().First(Function(button) button.Text = answer).PerformClick()
             End Sub
-        timer.Start()
         Click(Forms.Form1.Guna2Button1)
+        Dim painting = Stopwatch.StartNew()
+        While painting.ElapsedMilliseconds < 1000
+            Application.DoEvents()
+        End While
+        Dim preview = Forms.Form3.Guna2Panel1.RectangleToScreen(Forms.Form3.Guna2Panel1.ClientRectangle)
+        timer.Start()
         Click(Forms.Form3.Guna2Button2)
         timer.Dispose()
-        Return settingsHidden
+        Return preview
     End Function
 
     <Fact>
@@ -71,11 +78,17 @@ Public Class SettingsWindowTests
         Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
         Try
             Dim photo = Path.Combine(folder, "week.png")
-            Assert.True(TakePhoto(photo, "Save"))
+            Dim preview = TakePhoto(photo, "Save")
             Dim area = Screen.FromHandle(Forms.Form1.Handle).WorkingArea
-            Using image As Image = Image.FromFile(photo)
+            Using image As New Bitmap(photo)
                 Assert.Equal(Imaging.ImageFormat.Png, image.RawFormat)
                 Assert.Equal(area.Size, image.Size)
+                Dim fill = Forms.Form3.Guna2Panel1.FillColor.ToArgb()
+                For x = preview.Left To preview.Right - 1
+                    For y = preview.Top To preview.Bottom - 1
+                        Assert.NotEqual(fill, image.GetPixel(x - area.X, y - area.Y).ToArgb())
+                    Next
+                Next
             End Using
 
             Dim cancelled = Path.Combine(folder, "cancelled.png")
