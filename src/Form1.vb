@@ -89,48 +89,48 @@ Partial Public Class Form1
         ElseIf My.Settings.Color = "Gray" Then
             Form3.Guna2Panel1.FillColor = Color.Gray
         End If
-        ' Each tile is bound to exactly one setting, Set1 to Set35; rows hold 7, 7, 6, 5, 5 and 5
-        ' tiles, which gives 35.
-        Guna2TileButton2.Text = My.Settings.Set1 'MONDAY
-        Guna2TileButton9.Text = My.Settings.Set2 'TUESDAY
-        Guna2TileButton10.Text = My.Settings.Set3 'WEDNESDAY
-        Guna2TileButton11.Text = My.Settings.Set4 'THURSDAY
-        Guna2TileButton12.Text = My.Settings.Set5 'FRIDAY
-        Guna2TileButton17.Text = My.Settings.Set6 'SATURDAY
-        Guna2TileButton16.Text = My.Settings.Set7 'SUNDAY
+        ' Each tile is bound to exactly one setting, Set1 to Set35, and sits under the day named
+        ' in its comment; the groups below hold 7, 7, 6, 5, 5 and 5 tiles, which gives 35.
+        Guna2TileButton2.Text = My.Settings.Set1 'SUNDAY
+        Guna2TileButton9.Text = My.Settings.Set2 'SUNDAY
+        Guna2TileButton10.Text = My.Settings.Set3 'SUNDAY
+        Guna2TileButton11.Text = My.Settings.Set4 'SUNDAY
+        Guna2TileButton12.Text = My.Settings.Set5 'SUNDAY
+        Guna2TileButton17.Text = My.Settings.Set6 'MONDAY
+        Guna2TileButton16.Text = My.Settings.Set7 'MONDAY
         '------------------------------------------------------ SET2
         Guna2TileButton15.Text = My.Settings.Set8 'MONDAY
-        Guna2TileButton14.Text = My.Settings.Set9 'TUESDAY
-        Guna2TileButton13.Text = My.Settings.Set10 'WEDNESDAY
-        Guna2TileButton22.Text = My.Settings.Set11 'THURSDAY
-        Guna2TileButton21.Text = My.Settings.Set12 'FRIDAY
-        Guna2TileButton20.Text = My.Settings.Set13 'SATURDAY
-        Guna2TileButton19.Text = My.Settings.Set14 'SUNDAY
+        Guna2TileButton14.Text = My.Settings.Set9 'MONDAY
+        Guna2TileButton13.Text = My.Settings.Set10 'MONDAY
+        Guna2TileButton22.Text = My.Settings.Set11 'TUESDAY
+        Guna2TileButton21.Text = My.Settings.Set12 'TUESDAY
+        Guna2TileButton20.Text = My.Settings.Set13 'TUESDAY
+        Guna2TileButton19.Text = My.Settings.Set14 'TUESDAY
         '------------------------------------------------------ SET3
-        Guna2TileButton18.Text = My.Settings.Set15 'MONDAY
-        Guna2TileButton27.Text = My.Settings.Set16 'TUESDAY
+        Guna2TileButton18.Text = My.Settings.Set15 'TUESDAY
+        Guna2TileButton27.Text = My.Settings.Set16 'WEDNESDAY
         Guna2TileButton26.Text = My.Settings.Set17 'WEDNESDAY
-        Guna2TileButton25.Text = My.Settings.Set18 'THURSDAY
-        Guna2TileButton24.Text = My.Settings.Set19 'FRIDAY
-        Guna2TileButton23.Text = My.Settings.Set20 'SATURDAY
+        Guna2TileButton25.Text = My.Settings.Set18 'WEDNESDAY
+        Guna2TileButton24.Text = My.Settings.Set19 'WEDNESDAY
+        Guna2TileButton23.Text = My.Settings.Set20 'WEDNESDAY
         '------------------------------------------------------ SET4
-        Guna2TileButton32.Text = My.Settings.Set21 'MONDAY
-        Guna2TileButton31.Text = My.Settings.Set22 'TUESDAY
-        Guna2TileButton30.Text = My.Settings.Set23 'WEDNESDAY
+        Guna2TileButton32.Text = My.Settings.Set21 'THURSDAY
+        Guna2TileButton31.Text = My.Settings.Set22 'THURSDAY
+        Guna2TileButton30.Text = My.Settings.Set23 'THURSDAY
         Guna2TileButton29.Text = My.Settings.Set24 'THURSDAY
-        Guna2TileButton28.Text = My.Settings.Set25 'FRIDAY
+        Guna2TileButton28.Text = My.Settings.Set25 'THURSDAY
         '------------------------------------------------------ SET5
-        Guna2TileButton37.Text = My.Settings.Set26 'MONDAY
-        Guna2TileButton36.Text = My.Settings.Set27 'TUESDAY
-        Guna2TileButton35.Text = My.Settings.Set28 'WEDNESDAY
-        Guna2TileButton34.Text = My.Settings.Set29 'THURSDAY
+        Guna2TileButton37.Text = My.Settings.Set26 'FRIDAY
+        Guna2TileButton36.Text = My.Settings.Set27 'FRIDAY
+        Guna2TileButton35.Text = My.Settings.Set28 'FRIDAY
+        Guna2TileButton34.Text = My.Settings.Set29 'FRIDAY
         Guna2TileButton33.Text = My.Settings.Set30 'FRIDAY
         '------------------------------------------------------ SET6
-        Guna2TileButton42.Text = My.Settings.Set31 'MONDAY
-        Guna2TileButton41.Text = My.Settings.Set32 'TUESDAY
-        Guna2TileButton40.Text = My.Settings.Set33 'WEDNESDAY
-        Guna2TileButton39.Text = My.Settings.Set34 'THURSDAY
-        Guna2TileButton38.Text = My.Settings.Set35 'FRIDAY
+        Guna2TileButton42.Text = My.Settings.Set31 'SATURDAY
+        Guna2TileButton41.Text = My.Settings.Set32 'SATURDAY
+        Guna2TileButton40.Text = My.Settings.Set33 'SATURDAY
+        Guna2TileButton39.Text = My.Settings.Set34 'SATURDAY
+        Guna2TileButton38.Text = My.Settings.Set35 'SATURDAY
         '------------------------------------------------------
     End Sub
 
